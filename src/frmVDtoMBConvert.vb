@@ -10,8 +10,7 @@ Public Class frmVDtoMBConvert
         'Collect all the parameters into one TVDParameters instance
 
         Try
-            ' If one box fails to convert, the assignments after it are skipped, and the
-            ' calculation still runs with whatever values were set.
+            ' If one box fails to convert, the user is told and nothing is calculated.
             With VD
                 .DropProteinVolume = Convert.ToSingle(txtVDProtVol.Text)
                 .DropReservoirVolume = Convert.ToSingle(txtVDResVol.Text)
@@ -27,7 +26,9 @@ Public Class frmVDtoMBConvert
                 .HygroscopicRatio = 1
             End With
         Catch
-
+            MsgBox("You must enter a valid floating point number in each field.", _
+            MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "Bad Number Format")
+            Exit Sub
         End Try
 
         ' Convert from vapour diffusion to concentration at t = infinity, the end state reached in microbatch,

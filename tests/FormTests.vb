@@ -7,11 +7,25 @@ Public Class FormTests
         Return frm
     End Function
 
-    ' Enters the time taken to crystallize, clicks "Calculate >>" and reads the result boxes from top
-    ' to bottom, then the actual equilibration time.
-    Private Shared Function Calculated(ByVal crystallizationTime As String) As String()
+    ' Runs the action and returns the captions of the message boxes that it shows, closing each.
+    Private Shared Function DialogCaptions(ByVal frm As Form, ByVal action As Action) As List(Of String)
+        Dim captions As New List(Of String)
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                           If f IsNot frm Then captions.Add(f.Text) : f.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return captions
+    End Function
+
+    ' Clicks "Calculate >>" with the form's values and reads the result boxes from top to bottom,
+    ' then the actual equilibration time.
+    Private Shared Function Calculated() As String()
         Using frm = ShownForm()
-            frm.txtXTime.Text = crystallizationTime
             frm.Button1.PerformClick()
             Return {frm.txtMBVolume.Text, frm.txtMBProteinConc.Text, frm.txtMBProteinSaltConc.Text, frm.txtMBSaltConc.Text,
                     frm.txtMBOrganicsConc.Text, frm.txtMBBufferConc.Text, frm.txtMBSpread.Text, frm.txtVDEquilibTime.Text}
@@ -38,36 +52,30 @@ Public Class FormTests
 
     <Fact>
     Public Sub EquilibrationTimeBoxKeepsTheFocusUntilANumberIsEntered()
-        Using frm = ShownForm(), timer As New Timer With {.Interval = 200}
-            Dim captions As New List(Of String)
-            AddHandler timer.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                           If f IsNot frm Then captions.Add(f.Text) : f.Close()
-                                       Next
-                                   End Sub
-            timer.Start()
+        Using frm = ShownForm()
             frm.txt1MEqu.Focus()
             frm.txt1MEqu.Text = "abc"
-            frm.txtXTime.Focus()
-            Assert.Equal({"Bad Number Format"}, captions)
+            Assert.Equal({"Bad Number Format"}, DialogCaptions(frm, Sub() frm.txtXTime.Focus()))
             Assert.Same(frm.txt1MEqu, frm.ActiveControl)
 
             frm.txt1MEqu.Text = "0.5"
-            frm.txtXTime.Focus()
-            Assert.Single(captions)
+            Assert.Empty(DialogCaptions(frm, Sub() frm.txtXTime.Focus()))
             Assert.Same(frm.txtXTime, frm.ActiveControl)
         End Using
     End Sub
 
     <Fact>
     Public Sub CalculateShowsTheMicrobatchDropForTheDefaults()
-        Assert.Equal({"0.21", "9.70", "48.48", "1.55", "4.8%", "97.0", "0.0%", "0.3"}, Calculated("5"))
+        Assert.Equal({"0.21", "9.70", "48.48", "1.55", "4.8%", "97.0", "0.0%", "0.3"}, Calculated())
     End Sub
 
     <Fact>
-    Public Sub CalculateRunsOnWithTheValuesSetBeforeABoxThatFailsToConvert()
-        ' The hygroscopic ratio stays 0, so the protein's salt draws no water.
-        Assert.Equal({"0.20", "10.00", "50.00", "1.60", "5.0%", "100.0", "50.0%", "0.3"}, Calculated("abc"))
+    Public Sub CalculateWarnsAndShowsNoResultWhenABoxIsLeftEmpty()
+        Using frm = ShownForm()
+            frm.txtResSaltConc.Text = ""
+            Assert.Equal({"Bad Number Format"}, DialogCaptions(frm, Sub() frm.Button1.PerformClick()))
+            Assert.Equal("", frm.txtMBVolume.Text & frm.txtMBSpread.Text & frm.txtVDEquilibTime.Text)
+        End Using
     End Sub
 
     <Fact>
